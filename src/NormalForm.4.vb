@@ -1,13 +1,6 @@
 Partial Public Class NormalForm
     Inherits ProcItemForm.ProcItemForm
 
-    Private Const SUBNO_COMMON As Integer = &H2710
-    Private Const SUBNO_ORIGINAL_MODELPAGENO1 As Integer = &H186A0
-    Private Const SUBNO_ORIGINAL_MODELPAGENO2 As Integer = &H1ADB0
-    Private Const SUBNO_ORIGINAL_MODELPAGENO3 As Integer = &H1D4C0
-    Private Const SUBNO_ORIGINAL_MODELPAGENO4 As Integer = &H1FBD0
-    Private Const SUBNO_ORIGINAL_MODELPAGENO5 As Integer = &H222E0
-
     Private Sub NormalForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.imgMain.magnification = -1
         Me.imgMain.subNo = SUBNO_COMMON

@@ -1,0 +1,174 @@
+' Stand-in for the controller library FZ_CustomControl: labels, buttons, check boxes, radio buttons and panels.
+Namespace FZ_CustomControl
+    Public Class LabelEx
+        Inherits Label
+        Public Property DataIdent As String = ""
+        Public Property DataType As DATATYPE
+        Public Property RefreshWindow As Control
+        Public Property StopChangeEvent As Boolean
+        Public Property TextIdent As String = ""
+        Public Property TransparentBackground As Boolean
+        Public Property UnitNo As Integer = -1
+        Public Property PasswordChar As Char
+    End Class
+
+    Public Class ImageButton
+        Inherits Button
+        Public Property DataIdent As String = ""
+        Public Property DataType As DATATYPE
+        Public Property RefreshWindow As Control
+        Public Property StopChangeEvent As Boolean
+        Public Property TextIdent As String = ""
+        Public Property TransparentBackground As Boolean
+        Public Property UnitNo As Integer = -1
+        Public Property BorderColor As Color
+        Public Property ButtonStyle As ButtonStyle
+        Public Property DropDownMenu As ContextMenu
+        Public Property Icon As Image
+        Public Property IconDisabled As Image
+        Public Property ImageDisabled As Image
+        Public Property ImageEnabledOFF As Image
+        Public Property ImageEnabledON As Image
+    End Class
+
+    ''' <summary>Stores ValueOn or ValueOff on every change once bound, and raises CheckStateChanged also for a change from code.</summary>
+    Public Class CheckBoxEx
+        Inherits CheckBox
+        Implements IBoundControl
+        Public Property DataIdent As String = ""
+        Public Property DataType As DATATYPE
+        Public Property RefreshWindow As Control
+        Public Property TextIdent As String = ""
+        Public Property UnitNo As Integer = -1
+        Public Property ValueOn As Integer = 1
+        Public Property ValueOff As Integer = 0
+        Private owner As ProcItemForm.ProcItemForm
+        Private raisedState As CheckState
+
+        Friend ReadOnly Property IsBound As Boolean Implements IBoundControl.IsBound
+            Get
+                Return DataIdent <> ""
+            End Get
+        End Property
+
+        Friend Sub Bind(form As ProcItemForm.ProcItemForm) Implements IBoundControl.Bind
+            owner = form
+            Checked = (form.UnitDataN(DataIdent) = ValueOn)
+        End Sub
+
+        Protected Overrides Sub OnCheckedChanged(e As EventArgs)
+            If Binding.Loading Then raisedState = CheckState : Return
+            Binding.StoreN(owner, DataIdent, If(Checked, ValueOn, ValueOff), RefreshWindow)
+            MyBase.OnCheckedChanged(e)
+            OnCheckStateChanged(e)
+        End Sub
+
+        Protected Overrides Sub OnCheckStateChanged(e As EventArgs)
+            If Binding.Loading OrElse raisedState = CheckState Then raisedState = CheckState : Return
+            raisedState = CheckState
+            Binding.StoreN(owner, DataIdent, If(Checked, ValueOn, ValueOff), RefreshWindow)
+            MyBase.OnCheckStateChanged(e)
+        End Sub
+    End Class
+
+    ''' <summary>Stores its Value when a person checks it.</summary>
+    Public Class RadioButtonEx
+        Inherits RadioButton
+        Implements IBoundControl
+        Public Property DataIdent As String = ""
+        Public Property DataType As DATATYPE
+        Public Property RefreshWindow As Control
+        Public Property TextIdent As String = ""
+        Public Property TransparentBackground As Boolean
+        Public Property UnitNo As Integer = -1
+        Public Property Value As Integer
+        Private owner As ProcItemForm.ProcItemForm
+        Private clicked As Boolean
+
+        Friend ReadOnly Property IsBound As Boolean Implements IBoundControl.IsBound
+            Get
+                Return DataIdent <> ""
+            End Get
+        End Property
+
+        Friend Sub Bind(form As ProcItemForm.ProcItemForm) Implements IBoundControl.Bind
+            owner = form
+            If CInt(form.UnitDataN(DataIdent)) = Value Then Checked = True
+        End Sub
+
+        Protected Overrides Sub OnClick(e As EventArgs)
+            clicked = True
+            Try
+                MyBase.OnClick(e)
+            Finally
+                clicked = False
+            End Try
+        End Sub
+
+        Protected Overrides Sub OnCheckedChanged(e As EventArgs)
+            If Binding.Loading Then Return
+            If clicked AndAlso Checked Then Binding.StoreN(owner, DataIdent, Value, RefreshWindow)
+            MyBase.OnCheckedChanged(e)
+        End Sub
+    End Class
+
+    ''' <summary>A panel with a frame and its title.</summary>
+    Public Class GroupPanel
+        Inherits Panel
+        Public Property TextIdent As String = ""
+        Public Property TransparentBackground As Boolean
+        Public Property FrameColor As Color = Color.RoyalBlue
+        Public Property FrameWidth As Integer = 2
+        Public Property TitleColor As Color = Color.Black
+        Public Property TitleFont As Font
+        Public Property TitleText As String = ""
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If FrameWidth > 0 Then
+                Using pen As New Pen(FrameColor, FrameWidth)
+                    e.Graphics.DrawRectangle(pen, FrameWidth \ 2, FrameWidth \ 2, Width - FrameWidth, Height - FrameWidth)
+                End Using
+            End If
+            If TitleText <> "" Then
+                Using brush As New SolidBrush(TitleColor)
+                    e.Graphics.DrawString(TitleText, If(TitleFont, Font), brush, FrameWidth + 2, FrameWidth + 1)
+                End Using
+            End If
+        End Sub
+    End Class
+
+    ''' <summary>One button per page of its TabControl, each selecting its page.</summary>
+    Public Class TabSwitchButtons
+        Inherits FlowLayoutPanel
+        Private tabs As TabControl
+        Public Property ButtonImageDisabled As Image
+        Public Property ButtonImageOFF As Image
+        Public Property ButtonImageON As Image
+        Public Property ButtonWidth As Integer = 120
+
+        Public Property TabControl As TabControl
+            Get
+                Return tabs
+            End Get
+            Set(value As TabControl)
+                tabs = value
+                Controls.Clear()
+                If value Is Nothing Then Return
+                For i As Integer = 0 To value.TabPages.Count - 1
+                    Dim page As Integer = i
+                    Dim button As New Button With {.Text = value.TabPages(i).Text, .Width = ButtonWidth, .Height = Height, .Margin = Padding.Empty, .Font = New Font(Font.FontFamily, 6), .Name = "tabButton" & i}
+                    AddHandler button.Click, Sub() tabs.SelectedIndex = page
+                    Controls.Add(button)
+                Next
+            End Set
+        End Property
+    End Class
+
+    ''' <summary>A message box that returns the button chosen.</summary>
+    Public NotInheritable Class MessageDialog
+        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons) As DialogResult
+            Return MessageBox.Show(text, caption, buttons)
+        End Function
+    End Class
+End Namespace
