@@ -1,0 +1,53 @@
+' Test helper: opens a screen as the host example does, finds its controls and answers modal dialogs.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Friend Module Screens
+    ''' <summary>A scene with a CharacterRecognition unit (edited), two dictionary units, a barcode and a 2D code unit.</summary>
+    Friend Const BaseScene As String =
+        "scene 0 = Line A" & vbLf & "scene 1 = Line B" & vbLf & "current scene = 0" & vbLf &
+        "unit 0 0 = CharacterRecognition, Read" & vbLf & "unit 0 1 = CharacterDictionary, Dict A" & vbLf &
+        "unit 0 2 = Barcode, Code" & vbLf & "unit 0 3 = CharacterDictionary, Dict B" & vbLf &
+        "unit 0 4 = 2DCode, Matrix" & vbLf & "unit 0 5 = Position, Other" & vbLf &
+        "unit 1 0 = CharacterDictionary, Dict C" & vbLf & "edited unit = 0" & vbLf
+
+    ''' <summary>Loads BaseScene plus the given ident=value lines, creates the screen and shows it.</summary>
+    Friend Function Open(kind As String, ParamArray data As String()) As ProcItemForm.ProcItemForm
+        Controller.LoadText(BaseScene & String.Join(vbLf, data))
+        Dim screen As ProcItemForm.ProcItemForm = Host.CreateScreen(kind)
+        screen.Show()
+        Application.DoEvents()
+        Return screen
+    End Function
+
+    Friend Function Find(Of T As Control)(parent As Control, name As String) As T
+        Dim found As Control() = parent.Controls.Find(name, True)
+        Assert.True(found.Length > 0, "no control " & name)
+        Return CType(found(0), T)
+    End Function
+
+    Friend Function N(ident As String) As Double
+        Return Controller.GetN(ident)
+    End Function
+
+    ''' <summary>Runs act; the first other form that opens meanwhile is handed to answer, which must close it.</summary>
+    Friend Sub AnswerDialog(act As Action, answer As Action(Of Form))
+        Dim known As New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                       If Not known.Contains(f) AndAlso f.Visible Then
+                                           timer.Stop()
+                                           answer(f)
+                                           Return
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            act()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+    End Sub
+End Module
