@@ -82,8 +82,9 @@ Namespace FZ_CustomControl
         End Sub
     End Class
 
-    ''' <summary>Stores its SelectedIndex when a person chooses an item; SelectedIndexChanged is raised
-    ''' for a person's choice only, so a list refilled or selected from code stores nothing.</summary>
+    ''' <summary>Stores its SelectedIndex when a person chooses an item (a key, or the open list);
+    ''' SelectedIndexChanged is raised for a person's choice only, so a list refilled or selected
+    ''' from code stores nothing.</summary>
     Public Class ComboBoxEx
         Inherits ComboBox
         Implements IBoundControl
@@ -105,14 +106,21 @@ Namespace FZ_CustomControl
             If index >= 0 AndAlso index < Items.Count Then SelectedIndex = index
         End Sub
 
-        Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
+        Private keyed As Boolean
+
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            keyed = True
+            Try
+                MyBase.OnKeyDown(e)
+            Finally
+                keyed = False
+            End Try
         End Sub
 
-        Protected Overrides Sub OnSelectionChangeCommitted(e As EventArgs)
-            If Binding.Loading Then Return
+        Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
+            If Binding.Loading OrElse Not (keyed OrElse DroppedDown) Then Return
             Binding.StoreN(owner, DataIdent, SelectedIndex, RefreshWindow)
             MyBase.OnSelectedIndexChanged(e)
-            MyBase.OnSelectionChangeCommitted(e)
         End Sub
     End Class
 End Namespace

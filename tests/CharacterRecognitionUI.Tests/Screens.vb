@@ -25,6 +25,20 @@ Friend Module Screens
         Return CType(found(0), T)
     End Function
 
+    ''' <summary>Chooses an item as a person does: from the open list.</summary>
+    Friend Sub Choose(list As ComboBox, index As Integer)
+        list.DroppedDown = True
+        list.SelectedIndex = index
+        list.DroppedDown = False
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Types a value into a value control's box (name "box" inside it), as a person does.</summary>
+    Friend Sub Enter(valueControl As Control, value As Decimal)
+        Find(Of NumericUpDown)(valueControl, "box").Value = value
+        Application.DoEvents()
+    End Sub
+
     Friend Function N(ident As String) As Double
         Return Controller.GetN(ident)
     End Function
