@@ -888,5 +888,6 @@ Partial Public Class NormalForm
         Call InitializeComponentPart5()
         Call InitializeComponentPart6()
         Call InitializeComponentPart7()
+        Call InitializeComponentPart8()
     End Sub
 End Class

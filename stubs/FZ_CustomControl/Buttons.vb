@@ -165,10 +165,18 @@ Namespace FZ_CustomControl
         End Property
     End Class
 
-    ''' <summary>A message box that returns the button chosen.</summary>
+    ''' <summary>A message box that returns the button chosen: a small form whose label "message" holds the
+    ''' text and whose buttons (OK, or Yes and No) close it with their result.</summary>
     Public NotInheritable Class MessageDialog
         Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons) As DialogResult
-            Return MessageBox.Show(text, caption, buttons)
+            Using box As New Form With {.Text = caption, .FormBorderStyle = FormBorderStyle.FixedDialog, .StartPosition = FormStartPosition.CenterScreen, .ClientSize = New Size(360, 110), .MinimizeBox = False, .MaximizeBox = False, .ShowInTaskbar = False}
+                box.Controls.Add(New Label With {.Name = "message", .Text = text, .Location = New Point(10, 10), .Size = New Size(340, 60)})
+                Dim results As DialogResult() = If(buttons = MessageBoxButtons.YesNo, {DialogResult.Yes, DialogResult.No}, {DialogResult.OK})
+                For i As Integer = 0 To results.Length - 1
+                    box.Controls.Add(New Button With {.Text = results(i).ToString(), .Name = results(i).ToString(), .DialogResult = results(i), .Location = New Point(270 - 90 * (results.Length - 1 - i), 75)})
+                Next
+                Return box.ShowDialog()
+            End Using
         End Function
     End Class
 End Namespace
