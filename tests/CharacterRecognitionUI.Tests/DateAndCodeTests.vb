@@ -12,7 +12,8 @@ Public Class DateAndCodeTests
     End Sub
 
     Private Shared Sub Click(screen As NormalForm, name As String)
-        Find(Of Control)(screen, name).GetType().GetMethod("PerformClick").Invoke(Find(Of Control)(screen, name), Nothing)
+        Dim control As Object = Find(Of Control)(screen, name)
+        control.PerformClick()
         Application.DoEvents()
     End Sub
 
