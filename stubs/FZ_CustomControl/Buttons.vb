@@ -12,8 +12,41 @@ Namespace FZ_CustomControl
         Public Property PasswordChar As Char
     End Class
 
+    ''' <summary>A button that, like the controller's key buttons, takes no focus: a click leaves the focus
+    ''' where it is (ExpressionForm's keys insert only while its text box has the focus). Under Mono a real
+    ''' click selects a button through Select(directed, forward), which does nothing here; CanSelect stays
+    ''' True, so PerformClick still clicks.</summary>
     Public Class ImageButton
         Inherits Button
+
+        Public Sub New()
+            TabStop = False
+        End Sub
+
+        Protected Overrides Sub [Select](directed As Boolean, forward As Boolean)
+        End Sub
+
+        Private pressed As Boolean
+
+        Protected Overrides Sub OnMouseDown(mevent As MouseEventArgs)
+            pressed = True
+            Invalidate()
+            MyBase.OnMouseDown(mevent)
+        End Sub
+
+        Protected Overrides Sub OnMouseUp(mevent As MouseEventArgs)
+            pressed = False
+            Invalidate()
+            MyBase.OnMouseUp(mevent)
+        End Sub
+
+        ''' <summary>Mono's Button leaves out a caption taller than its face allows (a 10 pt caption on a
+        ''' 23 pixel high button), so the face and its caption are drawn here.</summary>
+        Protected Overrides Sub OnPaint(pevent As PaintEventArgs)
+            Dim state As VisualStyles.PushButtonState = If(Not Enabled, VisualStyles.PushButtonState.Disabled,
+                If(pressed, VisualStyles.PushButtonState.Pressed, VisualStyles.PushButtonState.Normal))
+            ButtonRenderer.DrawButton(pevent.Graphics, ClientRectangle, Text, Font, False, state)
+        End Sub
         Public Property DataIdent As String = ""
         Public Property DataType As DATATYPE
         Public Property RefreshWindow As Control
