@@ -1,6 +1,9 @@
 ' Stand-in for the controller library FZ_CustomControl: the value controls. Each holds plain WinForms
 ' boxes that a person steps or types in; a change made there is stored, a value set from code is not.
-' StopChangeEvent True keeps a value set from code from raising ValueChanged.
+' ValueChanged is raised for every change once SetControls has bound the control, also for a value set
+' from code while StopChangeEvent is True (the designers set it True on nearly every control, and the
+' page buttons of tab 3 and the listProcessFlag guards rely on that event); before binding (the designer's
+' own settings, forms that never call SetControls) a value set from code raises nothing.
 Namespace FZ_CustomControl
     Public Class ValueSetControl
         Inherits UserControl
@@ -87,7 +90,7 @@ Namespace FZ_CustomControl
         End Sub
 
         Private Sub Box_ValueChanged(sender As Object, e As EventArgs) Handles Box.ValueChanged
-            If Binding.Loading OrElse (fromCode AndAlso StopChangeEvent) Then Return
+            If Binding.Loading OrElse (fromCode AndAlso owner Is Nothing) Then Return
             If Not fromCode Then Binding.StoreN(owner, DataIdent, Value, RefreshWindow)
             RaiseEvent ValueChanged(Me, e)
         End Sub
