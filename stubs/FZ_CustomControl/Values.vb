@@ -109,15 +109,15 @@ Namespace FZ_CustomControl
         End Property
     End Class
 
-    ''' <summary>A track bar beside a value box; Measurement is the value.</summary>
+    ''' <summary>A track bar beside a value box under its title; Measurement is the value.</summary>
     Public Class SliderSet
         Inherits ValueSetControl
         Private WithEvents bar As New TrackBar With {.Dock = DockStyle.Fill, .AutoSize = False, .Name = "bar"}
         Public Property LargeChange As Integer
         Public Property SmallChange As Integer
+        Private ReadOnly titleLabel As New Label With {.Dock = DockStyle.Top, .AutoSize = True, .Name = "title"}
         Public Property SliderStyle As ARRAYSTYLE
         Public Property TickStyle As TickStyle
-        Public Property Title As String = ""
         Public Property TrackBarOnly As Boolean
 
         Public Sub New()
@@ -125,7 +125,17 @@ Namespace FZ_CustomControl
             Box.Width = 70
             Controls.Add(bar)
             bar.BringToFront()
+            Controls.Add(titleLabel)
         End Sub
+
+        Public Property Title As String
+            Get
+                Return titleLabel.Text
+            End Get
+            Set(value As String)
+                titleLabel.Text = value
+            End Set
+        End Property
 
         Public Property TickFrequency As Integer
             Get
