@@ -1,6 +1,9 @@
 ' Stand-in for the controller library FZ_CustomControl: the value controls. Each holds plain WinForms
 ' boxes that a person steps or types in; a change made there is stored, a value set from code is not.
-' StopChangeEvent True keeps a value set from code from raising ValueChanged.
+' ValueChanged is raised for every change once SetControls has bound the control, also for a value set
+' from code while StopChangeEvent is True (the designers set it True on nearly every control, and the
+' page buttons of tab 3 and the listProcessFlag guards rely on that event); before binding (the designer's
+' own settings, forms that never call SetControls) a value set from code raises nothing.
 Namespace FZ_CustomControl
     Public Class ValueSetControl
         Inherits UserControl
@@ -87,7 +90,7 @@ Namespace FZ_CustomControl
         End Sub
 
         Private Sub Box_ValueChanged(sender As Object, e As EventArgs) Handles Box.ValueChanged
-            If Binding.Loading OrElse (fromCode AndAlso StopChangeEvent) Then Return
+            If Binding.Loading OrElse (fromCode AndAlso owner Is Nothing) Then Return
             If Not fromCode Then Binding.StoreN(owner, DataIdent, Value, RefreshWindow)
             RaiseEvent ValueChanged(Me, e)
         End Sub
@@ -106,15 +109,15 @@ Namespace FZ_CustomControl
         End Property
     End Class
 
-    ''' <summary>A track bar beside a value box; Measurement is the value.</summary>
+    ''' <summary>A track bar beside a value box under its title; Measurement is the value.</summary>
     Public Class SliderSet
         Inherits ValueSetControl
         Private WithEvents bar As New TrackBar With {.Dock = DockStyle.Fill, .AutoSize = False, .Name = "bar"}
         Public Property LargeChange As Integer
         Public Property SmallChange As Integer
+        Private ReadOnly titleLabel As New Label With {.Dock = DockStyle.Top, .AutoSize = True, .Name = "title"}
         Public Property SliderStyle As ARRAYSTYLE
         Public Property TickStyle As TickStyle
-        Public Property Title As String = ""
         Public Property TrackBarOnly As Boolean
 
         Public Sub New()
@@ -122,7 +125,17 @@ Namespace FZ_CustomControl
             Box.Width = 70
             Controls.Add(bar)
             bar.BringToFront()
+            Controls.Add(titleLabel)
         End Sub
+
+        Public Property Title As String
+            Get
+                Return titleLabel.Text
+            End Get
+            Set(value As String)
+                titleLabel.Text = value
+            End Set
+        End Property
 
         Public Property TickFrequency As Integer
             Get
