@@ -158,8 +158,8 @@ Partial Public Class NormalForm
         ' CHARACTERLIST must be at least index + 1 characters long; position index gives the
         ' character shown for that row.
         lblCharacter.Text = GetText("Character") + " " + CHARACTERLIST.Substring(index, 1)
-        valRespectiveDiff.DataIdent = "lowerDiff" + index.ToString("00")
-        valRespectiveScore.DataIdent = "lowerScore" + index.ToString("00")
+        valRespectiveDiff.DataIdent = "lowerDiff" + index.ToString
+        valRespectiveScore.DataIdent = "lowerScore" + index.ToString
 
         ' listProcessFlag stays True while the two controls below are loaded from the list, so
         ' their ValueChanged handlers return at once instead of writing the row's values back into

@@ -183,6 +183,7 @@ Public Class NormalFormTests
             Enter(score, 70)
             Enter(diff, 20)
             Assert.Equal({70.0, 20.0, 0.0}, {N("lowerScore5"), N("lowerDiff5"), N("lowerScore4")})
+            Assert.False(Controller.Data.ContainsKey("lowerScore05"), "the row is stored under one name only")
             Assert.Equal("70", list.Items(5).SubItems(1).Text)
             ChooseRow(list, 2)
             Assert.Equal(0.0, score.Value)
