@@ -59,7 +59,8 @@ Namespace FZ_CustomControl
     End Class
 
     ''' <summary>Holds one figure: element 0 carries the coordinate count in its low 16 bits, the
-    ''' coordinates follow (a rectangle: left, top, right, bottom in image coordinates).</summary>
+    ''' coordinates follow (a rectangle: left, top, right, bottom in image coordinates). A dragged
+    ''' rectangle replaces the figure and its kind (RectangleKind, as in the example scene file).</summary>
     Public Class FigureSetControl
         Inherits Control
         Implements IBoundControl
@@ -83,6 +84,7 @@ Namespace FZ_CustomControl
         Public Property OrNotEnabled As Boolean
         Public Property SelectedIndex As Integer
         Public Event FigureChanged As EventHandler
+        Private Const RectangleKind As Integer = 1
         Private figure As Integer() = {0}
         Private WithEvents window As SetupImageWindow
         Private dragStart As Point?
@@ -161,6 +163,7 @@ Namespace FZ_CustomControl
             Dim a As Point = ToImage(dragStart.Value), b As Point = ToImage(e.Location)
             dragStart = Nothing
             If a = b Then window.Invalidate() : Return
+            FigureKind = RectangleKind
             figure = {4, Math.Min(a.X, b.X), Math.Min(a.Y, b.Y), Math.Max(a.X, b.X), Math.Max(a.Y, b.Y)}
             window.Invalidate()
             RaiseEvent FigureChanged(Me, EventArgs.Empty)
