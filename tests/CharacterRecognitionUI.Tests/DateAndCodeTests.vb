@@ -2,45 +2,6 @@ Imports CharacterRecognition_UI
 
 ''' <summary>J11 date verification (tab 5) and J12 code strings with file load/save (tab 6).</summary>
 Public Class DateAndCodeTests
-    Private Shared Function S(ident As String) As String
-        Return Controller.GetS(ident)
-    End Function
-
-    Private Shared Sub ShowTab(screen As NormalForm, page As Integer)
-        Find(Of Button)(screen, "tabButton" & page).PerformClick()
-        Application.DoEvents()
-    End Sub
-
-    Private Shared Sub Click(screen As NormalForm, name As String)
-        Dim control As Object = Find(Of Control)(screen, name)
-        control.PerformClick()
-        Application.DoEvents()
-    End Sub
-
-    ''' <summary>Runs act and answers the dialogs that it opens one after another, in the order given.</summary>
-    Private Shared Sub AnswerDialogs(act As Action, ParamArray answers As Action(Of Form)())
-        Dim pending As New Queue(Of Action(Of Form))(answers)
-        Dim known As New List(Of Form)(Application.OpenForms.Cast(Of Form)())
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                       If Not known.Contains(f) AndAlso f.Visible AndAlso pending.Count > 0 Then
-                                           known.Add(f)
-                                           pending.Dequeue()(f)
-                                           Return
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            act()
-        Finally
-            timer.Stop()
-            timer.Dispose()
-        End Try
-        Assert.Equal(0, pending.Count)
-    End Sub
-
     ''' <summary>Answers the file dialog as a person does: types the path as the file name and accepts.</summary>
     Private Shared Function ChooseFile(path As String, Optional shown As List(Of String) = Nothing) As Action(Of Form)
         Return Sub(f)
@@ -124,12 +85,12 @@ Public Class DateAndCodeTests
         Try
             ShowTab(screen, 6)
             Dim startedIn As New List(Of String), shown As New List(Of String)
-            AnswerDialogs(Sub() Click(screen, "btnSaveFile"), ChooseFile(path, startedIn))
+            AnswerDialog(Sub() Click(screen, "btnSaveFile"), ChooseFile(path, startedIn))
             Assert.Equal({IO.Path.GetFileName(folder)}, startedIn.ToArray())
             Assert.Contains("stringYear1_07=SEVEN", IO.File.ReadAllLines(path))
             Click(screen, "rbYear1")
             Find(Of TextBox)(screen, "skc07").Text = "CHANGED"
-            AnswerDialogs(Sub() Click(screen, "btnSaveFile"), ChooseFile(path), Reply("No", shown))
+            AnswerDialog(Sub() Click(screen, "btnSaveFile"), ChooseFile(path), Reply("No", shown))
             Assert.Equal({"""" & folder & "\codes.txt"" already exists." & vbCrLf & "Overwrite it?"}, shown.ToArray())
             Assert.Contains("stringYear1_07=SEVEN", IO.File.ReadAllLines(path))
             screen.Dispose()
@@ -137,14 +98,14 @@ Public Class DateAndCodeTests
             screen = Open("normal")
             ShowTab(screen, 6)
             Assert.False(Find(Of CheckBox)(screen, "cbYear1").Checked)
-            AnswerDialogs(Sub() Click(screen, "btnLoadFile"), ChooseFile(path))
+            AnswerDialog(Sub() Click(screen, "btnLoadFile"), ChooseFile(path))
             Assert.Equal("SEVEN", S("stringYear1_07"))
             Assert.True(Find(Of CheckBox)(screen, "cbYear1").Checked)
             Click(screen, "rbYear1")
             Assert.Equal("SEVEN", Find(Of TextBox)(screen, "skc07").Text)
 
             IO.File.WriteAllText(IO.Path.Combine(folder, "bad.txt"), "not a code table")
-            AnswerDialogs(Sub() Click(screen, "btnLoadFile"), ChooseFile(IO.Path.Combine(folder, "bad.txt")), Reply("OK", shown))
+            AnswerDialog(Sub() Click(screen, "btnLoadFile"), ChooseFile(IO.Path.Combine(folder, "bad.txt")), Reply("OK", shown))
             Assert.Equal("The file could not be loaded.", shown.Last())
             Assert.Equal("SEVEN", Find(Of TextBox)(screen, "skc07").Text)
         Finally

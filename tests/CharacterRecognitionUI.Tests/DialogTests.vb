@@ -3,38 +3,6 @@ Imports CharacterRecognition_UI
 ''' <summary>The dialogs: teaching (J5), compare expressions (J8), NonstopForm edits (J17) and its OK and Cancel (J18).</summary>
 Public Class DialogTests
 
-    Private Shared Function S(ident As String) As String
-        Return Controller.GetS(ident)
-    End Function
-
-    ''' <summary>Clicks the named button of a screen or dialog, as a person does.</summary>
-    Private Shared Sub Click(parent As Control, name As String)
-        Find(Of Button)(parent, name).PerformClick()
-        Application.DoEvents()
-    End Sub
-
-    ''' <summary>Clicks a tab button of the screen's tab switch buttons.</summary>
-    Private Shared Sub ShowTab(screen As Form, page As Integer)
-        Click(screen, "tabButton" & page)
-    End Sub
-
-    ''' <summary>Clicks button on screen and answers the dialog it opens; a failure inside the answer
-    ''' closes the dialog and is thrown once the dialog has returned.</summary>
-    Private Shared Sub ClickAndAnswer(screen As Form, button As String, answer As Action(Of Form))
-        Dim failure As Exception = Nothing
-        AnswerDialog(Sub() Click(screen, button),
-                     Sub(dialog)
-                         Try
-                             Application.DoEvents()
-                             answer(dialog)
-                         Catch ex As Exception
-                             failure = ex
-                         End Try
-                         If dialog.Visible Then dialog.Close()
-                     End Sub)
-        If failure IsNot Nothing Then Throw New Exception("in the dialog: " & failure.Message, failure)
-    End Sub
-
     ''' <summary>The expression keyboard's text box with its caret at position.</summary>
     Private Shared Function Caret(dialog As Form, text As String, position As Integer) As TextBox
         Dim box As TextBox = Find(Of TextBox)(dialog, "txtString")
@@ -56,7 +24,7 @@ Public Class DialogTests
             ShowTab(screen, 1)
             Dim shown As String() = Nothing, reflected As String() = Nothing
             Dim simple As Boolean = True, groupEnabled As Boolean = False
-            ClickAndAnswer(screen, "btnTeach",
+            AnswerDialog(Sub() Click(screen, "btnTeach"),
                            Sub(teach)
                                Dim fields = Enumerable.Range(0, 4).Select(Function(i) Find(Of TextBox)(teach, "skbFormat" & i)).ToArray()
                                shown = fields.Select(Function(f) f.Text).ToArray()
@@ -90,7 +58,7 @@ Public Class DialogTests
             ShowTab(screen, 1)
             Dim loaded As Boolean = False, enabledLoaded As Boolean = True, enabledOff As Boolean = False
             Dim storedOff As Double = -1, enabledOn As Boolean = True, storedOn As Double = -1
-            ClickAndAnswer(screen, "btnTeach",
+            AnswerDialog(Sub() Click(screen, "btnTeach"),
                            Sub(teach)
                                Dim box As CheckBox = Find(Of CheckBox)(teach, "chkLiteTeach")
                                Dim group As Control = Find(Of Control)(teach, "grpTeach")
@@ -126,7 +94,7 @@ Public Class DialogTests
         Try
             ShowTab(screen, 2)
             Dim opened As String = Nothing, typed As String = Nothing, stepped As String = Nothing
-            ClickAndAnswer(screen, "btnExpress1",
+            AnswerDialog(Sub() Click(screen, "btnExpress1"),
                            Sub(dialog)
                                Dim box As TextBox = Find(Of TextBox)(dialog, "txtString")
                                opened = box.Text
@@ -145,7 +113,7 @@ Public Class DialogTests
             Assert.Equal("ABmYY#C", stepped)
             Assert.Equal("ABmYY#C", Find(Of TextBox)(screen, "txtCompareString1").Text)
             Assert.Equal("ABmYY#C", S("compareString1"))
-            ClickAndAnswer(screen, "btnExpress1",
+            AnswerDialog(Sub() Click(screen, "btnExpress1"),
                            Sub(dialog)
                                Click(dialog, "btnFClear")
                                Click(dialog, "btnFCancel")
@@ -164,7 +132,7 @@ Public Class DialogTests
         Try
             Dim before = Snapshot()
             Dim opened As String = Nothing
-            ClickAndAnswer(screen, "btnExpress2",
+            AnswerDialog(Sub() Click(screen, "btnExpress2"),
                            Sub(dialog)
                                opened = Find(Of TextBox)(dialog, "txtString").Text
                                Click(dialog, "btnDvhh")
@@ -172,7 +140,7 @@ Public Class DialogTests
                            End Sub)
             Assert.Equal("X1", opened)
             Assert.Equal("X1vHH#", Find(Of TextBox)(screen, "txtCompareString2").Text)
-            ClickAndAnswer(screen, "btnExpress2",
+            AnswerDialog(Sub() Click(screen, "btnExpress2"),
                            Sub(dialog)
                                Click(dialog, "btnAA")
                                Click(dialog, "btnFCancel")
@@ -190,7 +158,7 @@ Public Class DialogTests
         Dim screen As NonstopForm = Open("nonstop", "checkMode = 2", "checkSet = 0")
         Try
             Dim results As New List(Of String)
-            ClickAndAnswer(screen, "btnExpress0",
+            AnswerDialog(Sub() Click(screen, "btnExpress0"),
                            Sub(dialog)
                                Dim box As TextBox = Nothing
                                Dim report = Sub() results.Add(box.Text & "|" & box.SelectionStart)
@@ -225,7 +193,7 @@ Public Class DialogTests
         Dim screen As NonstopForm = Open("nonstop", "checkMode = 2", "checkSet = 0")
         Try
             Dim results As New List(Of String)
-            ClickAndAnswer(screen, "btnExpress0",
+            AnswerDialog(Sub() Click(screen, "btnExpress0"),
                            Sub(dialog)
                                Dim label As Control = Find(Of Control)(dialog, "lblStringTooLong")
                                Dim box As TextBox = Nothing

@@ -60,10 +60,8 @@ Public Class ImageWindowTests
     Private Shared Function AnswerMessage(act As Action) As String
         Dim shown As String = Nothing
         AnswerDialog(act, Sub(f)
-                              Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
-                              shown = f.Text & ": " & If(text Is Nothing, "", CStr(text.GetValue(f)))
-                              f.Controls.OfType(Of Button)().First().PerformClick()
-                              If f.Visible Then f.DialogResult = DialogResult.OK
+                              shown = f.Text & ": " & f.Controls("message").Text
+                              Click(f, "OK")
                           End Sub)
         Return shown
     End Function
@@ -73,11 +71,6 @@ Public Class ImageWindowTests
         Find(Of FZ_CustomControl.FigureSetControl)(screen, "figMain").GetFigureData(data)
         Return data
     End Function
-
-    Private Shared Sub ShowTab(screen As NormalForm, tab As Integer)
-        Find(Of Button)(screen, "tabButton" & tab).PerformClick()
-        Application.DoEvents()
-    End Sub
 
     <Fact>
     Public Sub RegionDraggedOnTheImageIsPutBackUnlessItMatchesTheStoredFigure()

@@ -5,18 +5,6 @@ Imports FZ_CustomControl
 Public Class NormalFormTests
     Private Const SUBNO_COMMON As Integer = 10000
 
-    ''' <summary>Shows tab page n by its tab switch button, as a person does.</summary>
-    Private Shared Sub ShowTab(screen As Form, n As Integer)
-        Find(Of Button)(Find(Of Control)(screen, "tsbNormal"), "tabButton" & n).PerformClick()
-        Application.DoEvents()
-    End Sub
-
-    Private Shared Sub Click(screen As Form, name As String)
-        Dim control As Control = Find(Of Control)(screen, name)
-        If TypeOf control Is RadioButton Then CType(control, RadioButton).PerformClick() Else CType(control, Button).PerformClick()
-        Application.DoEvents()
-    End Sub
-
     ''' <summary>Clicks row n of a list view, as a person does: the list takes the focus and the row is focused and selected.</summary>
     Private Shared Sub ChooseRow(list As ListView, n As Integer)
         list.Focus()

@@ -43,15 +43,42 @@ Friend Module Screens
         Return Controller.GetN(ident)
     End Function
 
-    ''' <summary>Runs act; the first other form that opens meanwhile is handed to answer, which must close it.</summary>
-    Friend Sub AnswerDialog(act As Action, answer As Action(Of Form))
+
+    Friend Function S(ident As String) As String
+        Return Controller.GetS(ident)
+    End Function
+
+    ''' <summary>Clicks the named button or radio button, as a person does.</summary>
+    Friend Sub Click(parent As Control, name As String)
+        Dim control As Object = Find(Of Control)(parent, name)
+        control.PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Shows tab page n of NormalForm by its tab switch button.</summary>
+    Friend Sub ShowTab(screen As Form, page As Integer)
+        Click(screen, "tabButton" & page)
+    End Sub
+
+    ''' <summary>Runs act and answers the dialogs that it opens one after another with answers, in order (a
+    ''' dialog that never opens is not answered); a failure inside an answer closes its dialog and is thrown
+    ''' once act has returned.</summary>
+    Friend Sub AnswerDialog(act As Action, ParamArray answers As Action(Of Form)())
+        Dim pending As New Queue(Of Action(Of Form))(answers)
         Dim known As New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Dim failure As Exception = Nothing
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                       If Not known.Contains(f) AndAlso f.Visible Then
-                                           timer.Stop()
-                                           answer(f)
+                                       If Not known.Contains(f) AndAlso f.Visible AndAlso pending.Count > 0 Then
+                                           known.Add(f)
+                                           Try
+                                               Application.DoEvents()
+                                               pending.Dequeue()(f)
+                                           Catch ex As Exception
+                                               failure = ex
+                                               If f.Visible Then f.Close()
+                                           End Try
                                            Return
                                        End If
                                    Next
@@ -63,5 +90,6 @@ Friend Module Screens
             timer.Stop()
             timer.Dispose()
         End Try
+        If failure IsNot Nothing Then Throw New Exception("in the dialog: " & failure.Message, failure)
     End Sub
 End Module
