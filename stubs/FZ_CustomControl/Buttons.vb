@@ -47,6 +47,7 @@ Namespace FZ_CustomControl
                 If(pressed, VisualStyles.PushButtonState.Pressed, VisualStyles.PushButtonState.Normal))
             ButtonRenderer.DrawButton(pevent.Graphics, ClientRectangle, Text, Font, False, state)
         End Sub
+
         Public Property DataIdent As String = ""
         Public Property DataType As DATATYPE
         Public Property RefreshWindow As Control
