@@ -155,13 +155,17 @@ Public NotInheritable Class Controller
         End Try
     End Function
 
+    ''' <summary>Item ident and title of unit U of scene S; both "" past the last unit.</summary>
+    Private Shared Function UnitEntry(scene As Integer, unit As Integer) As String()
+        If scene < 0 OrElse scene >= Units.Count OrElse unit < 0 OrElse unit >= Units(scene).Count Then Return {"", ""}
+        Return Units(scene)(unit)
+    End Function
+
     Public Shared Function UnitItemIdent(scene As Integer, unit As Integer) As String
-        If scene < 0 OrElse scene >= Units.Count OrElse unit < 0 OrElse unit >= Units(scene).Count Then Return ""
-        Return Units(scene)(unit)(0)
+        Return UnitEntry(scene, unit)(0)
     End Function
 
     Public Shared Function UnitTitle(scene As Integer, unit As Integer) As String
-        If scene < 0 OrElse scene >= Units.Count OrElse unit < 0 OrElse unit >= Units(scene).Count Then Return ""
-        Return Units(scene)(unit)(1)
+        Return UnitEntry(scene, unit)(1)
     End Function
 End Class
