@@ -32,6 +32,14 @@ Namespace ProcItemForm
 
         Public unitNo As Integer
 
+        ''' <summary>True once the form's Load has finished.</summary>
+        Friend Property LoadFinished As Boolean
+
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            MyBase.OnLoad(e)
+            LoadFinished = True
+        End Sub
+
         Public Property UnitDataN(ident As String) As Double
             Get
                 Return get_UnitDataN(ident)

@@ -1,6 +1,7 @@
 ' Stand-in for the controller library FZ_CustomControl: how its controls are bound to the edited unit.
-' SetControls loads every bound control silently; afterwards a person's change is stored under the
-' control's current DataIdent before the control raises its change event, and its RefreshWindow redrawn.
+' SetControls loads every bound control and stores nothing; only a CheckBoxEx whose state the load changes
+' raises its change events. Afterwards a person's change is stored under the control's current DataIdent
+' before the control raises its change event, and its RefreshWindow redrawn.
 Namespace FZ_CustomControl
     Friend Interface IBoundControl
         ReadOnly Property IsBound As Boolean
@@ -8,7 +9,7 @@ Namespace FZ_CustomControl
     End Interface
 
     Friend NotInheritable Class Binding
-        ''' <summary>True while SetControls loads the controls: no control raises a change event then.</summary>
+        ''' <summary>True while SetControls loads the controls: nothing is stored then.</summary>
         Friend Shared Loading As Boolean
 
         Friend Shared Sub BindAll(form As ProcItemForm.ProcItemForm, parent As Control)

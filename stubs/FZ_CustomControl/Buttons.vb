@@ -65,7 +65,8 @@ Namespace FZ_CustomControl
         Public Property ImageEnabledON As Image
     End Class
 
-    ''' <summary>Stores ValueOn or ValueOff on every change once bound, and raises CheckStateChanged also for a change from code.</summary>
+    ''' <summary>Stores ValueOn or ValueOff on every change once bound, and raises CheckStateChanged also for a change from code;
+    ''' a change made by SetControls' load raises both events, as a plain CheckBox does, and stores nothing.</summary>
     Public Class CheckBoxEx
         Inherits CheckBox
         Implements IBoundControl
@@ -91,16 +92,15 @@ Namespace FZ_CustomControl
         End Sub
 
         Protected Overrides Sub OnCheckedChanged(e As EventArgs)
-            If Binding.Loading Then raisedState = CheckState : Return
-            Binding.StoreN(owner, DataIdent, If(Checked, ValueOn, ValueOff), RefreshWindow)
+            If Not Binding.Loading Then Binding.StoreN(owner, DataIdent, If(Checked, ValueOn, ValueOff), RefreshWindow)
             MyBase.OnCheckedChanged(e)
             OnCheckStateChanged(e)
         End Sub
 
         Protected Overrides Sub OnCheckStateChanged(e As EventArgs)
-            If Binding.Loading OrElse raisedState = CheckState Then raisedState = CheckState : Return
+            If raisedState = CheckState Then Return
             raisedState = CheckState
-            Binding.StoreN(owner, DataIdent, If(Checked, ValueOn, ValueOff), RefreshWindow)
+            If Not Binding.Loading Then Binding.StoreN(owner, DataIdent, If(Checked, ValueOn, ValueOff), RefreshWindow)
             MyBase.OnCheckStateChanged(e)
         End Sub
     End Class

@@ -82,9 +82,9 @@ Namespace FZ_CustomControl
         End Sub
     End Class
 
-    ''' <summary>Stores its SelectedIndex when a person chooses an item (a key, or the open list);
-    ''' SelectedIndexChanged is raised for a person's choice only, so a list refilled or selected
-    ''' from code stores nothing.</summary>
+    ''' <summary>Stores its SelectedIndex when a person chooses an item (a key, or the open list).
+    ''' A selection set from code stores nothing; it raises SelectedIndexChanged once the form's
+    ''' Load has finished, as a plain ComboBox does, and nothing during Load.</summary>
     Public Class ComboBoxEx
         Inherits ComboBox
         Implements IBoundControl
@@ -118,8 +118,10 @@ Namespace FZ_CustomControl
         End Sub
 
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
-            If Binding.Loading OrElse Not (keyed OrElse DroppedDown) Then Return
-            Binding.StoreN(owner, DataIdent, SelectedIndex, RefreshWindow)
+            Dim chosen As Boolean = keyed OrElse DroppedDown
+            Dim form As ProcItemForm.ProcItemForm = TryCast(FindForm(), ProcItemForm.ProcItemForm)
+            If Binding.Loading OrElse Not (chosen OrElse (form IsNot Nothing AndAlso form.LoadFinished)) Then Return
+            If chosen Then Binding.StoreN(owner, DataIdent, SelectedIndex, RefreshWindow)
             MyBase.OnSelectedIndexChanged(e)
         End Sub
     End Class

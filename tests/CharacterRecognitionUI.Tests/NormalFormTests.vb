@@ -128,7 +128,7 @@ Public Class NormalFormTests
     <Fact>
     Public Sub J6_JudgementLayoutsAndTheCharacterList()
         Dim screen As NormalForm = Open("normal", "checkMode = 0", "respectiveSetting = 0", "lowerScore5 = 44", "lowerDiff5 = 11",
-                                        "characterNum0 = 3", "checkSet = 0", "targetString0 = OLD", "allSetting = 1")
+                                        "characterNum0 = 3", "checkSet = 0", "targetString0 = OLD", "allSetting = 0")
         Try
             ShowTab(screen, 2)
             Dim count As Control = Find(Of Control)(screen, "grpCharaCount")
@@ -162,9 +162,6 @@ Public Class NormalFormTests
             Dim score As ValueSetControl = Find(Of ValueSetControl)(screen, "valRespectiveScore")
             Dim diff As ValueSetControl = Find(Of ValueSetControl)(screen, "valRespectiveDiff")
             Dim allSet As CheckBox = Find(Of CheckBox)(screen, "chkAllSet")
-            Assert.False(list.Enabled)
-            allSet.Checked = False
-            Assert.Equal(0.0, N("allSetting"))
             Assert.True(list.Enabled)
             ChooseRow(list, 5)
             Assert.Equal({44.0, 11.0}, {score.Value, diff.Value})
@@ -176,6 +173,7 @@ Public Class NormalFormTests
             ChooseRow(list, 2)
             Assert.Equal(0.0, score.Value)
             allSet.Checked = True
+            Assert.Equal(1.0, N("allSetting"))
             Assert.False(list.Enabled)
             Enter(diff, 9)
             Assert.True(Enumerable.Range(0, 41).All(Function(i) N("lowerDiff" & i) = 9.0 AndAlso list.Items(i).SubItems(2).Text = "9"))
@@ -235,13 +233,22 @@ Public Class NormalFormTests
 
     <Fact>
     Public Sub J9_DictionarySettings()
-        Dim screen As NormalForm = Open("normal", "dicScene = -1", "dicUnit = 3", "enableDB09 = 1", "enableDB10 = 0", "enableDB36 = 1")
+        Dim screen As NormalForm = Open("normal", "dicScene = -1", "dicUnit = 3", "enableDB09 = 1", "enableDB10 = 0", "enableDB36 = 1",
+                                        "dispDictionary = 1")
         Try
+            Dim page As Control = Find(Of Control)(screen, "grpPage")
+            Dim buttons As Func(Of Boolean()) = Function() {"btnLL", "btnL", "btnR", "btnRR"}.Select(Function(b) Find(Of Control)(screen, b).Enabled).ToArray()
+            Assert.True(page.Enabled)
+            Assert.Equal({False, False, True, True}, buttons())
             ShowTab(screen, 3)
             Dim units As ComboBox = Find(Of ComboBox)(screen, "cmbDicUnitNo")
             Choose(Find(Of ComboBox)(screen, "cmbDicScene"), 2)
-            Assert.Equal(1.0, N("dicScene"))
+            Assert.Equal({1.0, -1.0}, {N("dicScene"), N("dicUnit")})
             Assert.Equal({"None", "0.Dict C"}, units.Items.Cast(Of String)().ToArray())
+            Assert.Equal("None", units.Text)
+            ShowTab(screen, 4)
+            Assert.False(Find(Of Control)(screen, "btnMeasDicRegist").Enabled)
+            ShowTab(screen, 3)
             Choose(Find(Of ComboBox)(screen, "cmbDicScene"), 0)
             Assert.Equal(-1.0, N("dicScene"))
             Assert.Equal({"None", "1.Dict A", "3.Dict B"}, units.Items.Cast(Of String)().ToArray())
@@ -266,8 +273,9 @@ Public Class NormalFormTests
             Assert.False(Find(Of CheckBox)(screen, "chkEnableDB12").Checked)
             Click(screen, "btnMeasDicSet")
 
-            Dim page As Control = Find(Of Control)(screen, "grpPage")
             Dim dictRef As CheckBox = Find(Of CheckBox)(screen, "chkDispDictRef")
+            dictRef.Checked = False
+            Assert.Equal(0.0, N("dispDictionary"))
             Assert.False(page.Enabled)
             dictRef.Checked = True
             Assert.True(page.Enabled)
@@ -275,7 +283,6 @@ Public Class NormalFormTests
             Dim pageNo As Control = Find(Of Control)(screen, "numPageNo")
             Enter(pageNo, 3)
             Assert.Equal({3.0, 120000.0}, {N("pageNo"), SubNo(screen)})
-            Dim buttons As Func(Of Boolean()) = Function() {"btnLL", "btnL", "btnR", "btnRR"}.Select(Function(b) Find(Of Control)(screen, b).Enabled).ToArray()
             Assert.Equal({True, True, True, True}, buttons())
             Click(screen, "btnRR")
             Assert.Equal({5.0, 140000.0}, {N("pageNo"), SubNo(screen)})
@@ -351,7 +358,7 @@ Public Class NormalFormTests
     End Sub
 
     <Fact>
-    Public Sub LoadingStoresNothingAndRaisesNothing()
+    Public Sub LoadingStoresNothingAndRaisesOnlyCheckBoxEvents()
         Dim data As String() = {"dispBinImage = 1", "checkMode = 1", "respectiveSetting = 1", "dicScene = 1", "dicUnit = 0",
                                 "unitChoose = 4", "enableDB05 = 1", "lowerScore7 = 42", "judgeScore = 61", "maxWidth = 80",
                                 "upperCharacterCount0 = 9", "characterColor = 1", "formatString1 = AB", "compareString0 = X",
@@ -362,8 +369,8 @@ Public Class NormalFormTests
             Dim stored As New Dictionary(Of String, String)(Controller.Data, StringComparer.OrdinalIgnoreCase)
             Controller.LoadText(BaseScene & String.Join(vbLf, data))
             Assert.Equal(Controller.Data.OrderBy(Function(d) d.Key).ToArray(), stored.OrderBy(Function(d) d.Key).ToArray())
-            Assert.Equal(SUBNO_COMMON, SubNo(screen))
             Assert.True(Find(Of CheckBox)(screen, "chkDispBinImage").Checked)
+            Assert.Equal(&H2E30, SubNo(screen))
             Assert.Equal(61.0, Find(Of ValueSetControl)(screen, "valJudgeScore").Value)
             Assert.Equal("1.Line B", Find(Of ComboBox)(screen, "cmbDicScene").Text)
             Assert.Equal("0.Dict C", Find(Of ComboBox)(screen, "cmbDicUnitNo").Text)
@@ -393,16 +400,14 @@ Public Class NormalFormTests
 
     <Fact>
     Public Sub RefillingTheDictionaryListsKeepsDicSceneAndDicUnit()
-        Dim screen As NormalForm = Open("normal", "dicScene = -1", "dicUnit = 3")
+        Dim screen As NormalForm = Open("normal", "dicScene = 1", "dicUnit = 0")
         Try
             ShowTab(screen, 3)
-            Choose(Find(Of ComboBox)(screen, "cmbDicScene"), 2)
-            Assert.Equal("None", Find(Of ComboBox)(screen, "cmbDicUnitNo").Text)
-            Assert.Equal({1.0, 3.0}, {N("dicScene"), N("dicUnit")})
             screen.UpdateTargetData()
             screen.UpdateTargetData()
-            Assert.Equal({1.0, 3.0}, {N("dicScene"), N("dicUnit")})
+            Assert.Equal({1.0, 0.0}, {N("dicScene"), N("dicUnit")})
             Assert.Equal("1.Line B", Find(Of ComboBox)(screen, "cmbDicScene").Text)
+            Assert.Equal("0.Dict C", Find(Of ComboBox)(screen, "cmbDicUnitNo").Text)
         Finally
             screen.Dispose()
         End Try
