@@ -19,7 +19,7 @@ Partial Public Class NormalForm
 
         '計測パラメータページ
         grpMeasParameter.TitleText = GetText("grpMeasureParamSettig")
-        lblCharacter.Text = GetText("characterColor")
+        lblCharacterColor.Text = GetText("characterColor")
         rdoBlack.Text = GetText("characterColor0")
         rdoWhite.Text = GetText("characterColor1")
 

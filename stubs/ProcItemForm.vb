@@ -35,7 +35,9 @@ Namespace ProcItemForm
         ''' <summary>True once the form's Load has finished.</summary>
         Friend Property LoadFinished As Boolean
 
+        ''' <summary>Before the form's own Load handler runs, the controls show their captions (see ShowCaptions).</summary>
         Protected Overrides Sub OnLoad(e As EventArgs)
+            ShowCaptions(Me)
             MyBase.OnLoad(e)
             LoadFinished = True
         End Sub
@@ -89,8 +91,37 @@ Namespace ProcItemForm
             Return Controller.UnitTitle(scene, unit)
         End Function
 
-        ''' <summary>The text for ident from the item's text file (ident=text lines beside the plug-in), else the ident.</summary>
+        ''' <summary>Each control below parent whose TextIdent the item's text file holds shows that text (a
+        ''' GroupPanel as its title), and a list item written "##ident" shows the text for ident.</summary>
+        Private Sub ShowCaptions(parent As Control)
+            Dim text As String = Nothing
+            For Each child As Control In parent.Controls
+                If TypeOf child Is FZ_CustomControl.GroupPanel Then
+                    Dim group As FZ_CustomControl.GroupPanel = DirectCast(child, FZ_CustomControl.GroupPanel)
+                    If ItemTexts().TryGetValue(group.TextIdent, text) Then group.TitleText = text
+                ElseIf TypeOf child Is FZ_CustomControl.LabelEx OrElse TypeOf child Is FZ_CustomControl.ImageButton OrElse
+                       TypeOf child Is FZ_CustomControl.CheckBoxEx OrElse TypeOf child Is FZ_CustomControl.RadioButtonEx Then
+                    If ItemTexts().TryGetValue(CObj(child).TextIdent, text) Then child.Text = text
+                ElseIf TypeOf child Is ComboBox Then
+                    Dim items As ComboBox.ObjectCollection = DirectCast(child, ComboBox).Items
+                    For i As Integer = 0 To items.Count - 1
+                        Dim item As String = TryCast(items(i), String)
+                        If item IsNot Nothing AndAlso item.StartsWith("##") AndAlso ItemTexts().TryGetValue(item.Substring(2), text) Then items(i) = text
+                    Next
+                End If
+                ShowCaptions(child)
+            Next
+        End Sub
+
+        ''' <summary>The text for ident from the item's text file, else the ident.</summary>
         Public Function GetText(ident As String) As String
+            Dim text As String = Nothing
+            If ItemTexts().TryGetValue(ident, text) Then Return text
+            Return ident
+        End Function
+
+        ''' <summary>The item's text file: ident=text lines in the file beside the plug-in named after it.</summary>
+        Private Function ItemTexts() As Dictionary(Of String, String)
             If texts Is Nothing Then
                 texts = New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
                 Dim asm As Reflection.Assembly = Me.GetType().Assembly
@@ -102,9 +133,7 @@ Namespace ProcItemForm
                     Next
                 End If
             End If
-            Dim text As String = Nothing
-            If texts.TryGetValue(ident, text) Then Return text
-            Return ident
+            Return texts
         End Function
 
         ''' <summary>Binds every control below the form that carries a DataIdent to the edited unit.</summary>

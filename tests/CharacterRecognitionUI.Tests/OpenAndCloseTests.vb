@@ -14,6 +14,9 @@ Public Class OpenAndCloseTests
             Assert.Equal(3.0, N("dicUnit"))
             Assert.Equal("Measurement", Find(Of TabControl)(screen, "tcNormal").TabPages(1).Text)
             Assert.Equal("Detail settings", Find(Of Button)(screen, "btnDetailSetParams").Text)
+            Assert.Equal("Character colour", Find(Of Label)(screen, "lblCharacterColor").Text)
+            Assert.Equal("Line 1", Find(Of RadioButton)(screen, "rdoLineNo0").Text)
+            Assert.Equal("Generate verify string", Find(Of ComboBox)(screen, "cmbVerifyFormatMode").Items(0))
             Assert.Equal("7", Find(Of Label)(screen, "lblCharaCount0Val").Text)
             Assert.Equal("2", Find(Of Label)(screen, "lblCharaCount3Val").Text)
         Finally
@@ -40,6 +43,7 @@ Public Class OpenAndCloseTests
                                          "compareString2 = AB", "lowerScore5 = 44", "checkMode = 2", "checkSet = 1", "chkChoose2 = 1")
         Try
             Assert.Equal(70.0, Find(Of FZ_CustomControl.ValueSetControl)(screen, "valJudgeScore").Value)
+            Assert.Equal("Cancel", Find(Of Button)(screen, "btnCancel").Text)
             Assert.Equal(9.0, Find(Of FZ_CustomControl.LimitBox)(screen, "limCharaCount1").UppValue)
             Assert.Equal("AB", Find(Of TextBox)(screen, "txtCompareString2").Text)
             Assert.Equal("44", Find(Of ListView)(screen, "listParam").Items(5).SubItems(1).Text)
