@@ -10,6 +10,13 @@ Namespace FZ_CustomControl
         Public Property TransparentBackground As Boolean
         Public Property UnitNo As Integer = -1
         Public Property PasswordChar As Char
+
+        ''' <summary>Mono's Label leaves out a caption as tall as the label or taller (a 10 pt caption on a 16 pixel
+        ''' high label), so such a caption is drawn here from the top left.</summary>
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            If Font.Height < ClientSize.Height Then MyBase.OnPaint(e) : Return
+            TextRenderer.DrawText(e.Graphics, Text, Font, Point.Empty, If(Enabled, ForeColor, SystemColors.GrayText))
+        End Sub
     End Class
 
     ''' <summary>A button that, like the controller's key buttons, takes no focus: a click leaves the focus
