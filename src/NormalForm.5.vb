@@ -380,8 +380,8 @@ Partial Public Class NormalForm
         chkItaricRobust.Checked = (CInt(UnitDataN("italicRobust")) = 1)
 
         '太い「‐」閾値
-        limHyphen.UppValue = UnitDataN("hyphenLowThreshold")
-        limHyphen.LowValue = UnitDataN("hyphenHighThreshold")
+        limHyphen.LowValue = UnitDataN("hyphenLowThreshold")
+        limHyphen.UppValue = UnitDataN("hyphenHighThreshold")
 
         'フォントタイプ
         rdoFontNormal.Checked = (CInt(UnitDataN("fontNo")) = 0)
@@ -512,6 +512,7 @@ Partial Public Class NormalForm
         If (teachForm.ShowDialog() = DialogResult.OK) Then
             UnitDataN("teaching") = 1
         End If
+        teachForm.Dispose()
 
         UpdateUIParams()
 

@@ -756,8 +756,8 @@ Partial Public Class NormalForm
         '
         Me.limHyphen.ArrayMode = FZ_CustomControl.ARRAYSTYLE.NORMAL_
         Me.limHyphen.DataIdent = ""
-        Me.limHyphen.DataIdentLow = "hyphenHighThreshold"
-        Me.limHyphen.DataIdentUpp = "hyphenLowThreshold"
+        Me.limHyphen.DataIdentLow = "hyphenLowThreshold"
+        Me.limHyphen.DataIdentUpp = "hyphenHighThreshold"
         Me.limHyphen.DataType = FZ_CustomControl.DATATYPE.NUM
         Me.limHyphen.DecimalDigits = CType(0, Byte)
         Me.limHyphen.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)

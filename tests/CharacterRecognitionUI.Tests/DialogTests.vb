@@ -36,6 +36,8 @@ Public Class DialogTests
                                fields(2).Text = "R2X"
                                ' the controller's teaching changes the measurement parameters
                                Controller.SetN("threshold", 77)
+                               Controller.SetN("hyphenLowThreshold", 25)
+                               Controller.SetN("hyphenHighThreshold", 65)
                                Click(teach, "btnOK")
                            End Sub)
             Assert.Equal({"AB12", "", "", "Z9"}, shown)
@@ -45,6 +47,8 @@ Public Class DialogTests
             Assert.Equal({"R0", "R1", "R2X", "R3"}, Enumerable.Range(0, 4).Select(Function(i) S("teachString" & i)).ToArray())
             Assert.Equal(1.0, N("teaching"))
             Assert.Equal(77.0, Find(Of FZ_CustomControl.SliderSet)(screen, "sldTreshold").Measurement)
+            Dim hyphen As FZ_CustomControl.LimitBox = Find(Of FZ_CustomControl.LimitBox)(screen, "limHyphen")
+            Assert.Equal({25.0, 65.0}, {hyphen.LowValue, hyphen.UppValue})
         Finally
             screen.Dispose()
         End Try

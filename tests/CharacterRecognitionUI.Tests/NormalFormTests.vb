@@ -86,7 +86,7 @@ Public Class NormalFormTests
             Next
             Assert.Equal({1.0, 1.0, 0.0, 1.0, 1.0, 20.0, 40.0},
                          {N("characterColor"), N("readMode"), N("deleteFrame"), N("italicRobust"), N("rotationRobust"),
-                          N("hyphenHighThreshold"), N("hyphenLowThreshold")})
+                          N("hyphenLowThreshold"), N("hyphenHighThreshold")})
             Assert.Equal({"A90", "A91", "A92", "A93"}, {Controller.GetS("formatString0"), Controller.GetS("formatString1"),
                                                         Controller.GetS("formatString2"), Controller.GetS("formatString3")})
 
