@@ -423,7 +423,7 @@ Partial Public Class NormalForm
         Me.skbFormat3.ForFileName = False
         Me.skbFormat3.JapaneseEnabled = False
         Me.skbFormat3.Location = New System.Drawing.Point(112, 99)
-        Me.skbFormat3.MaxLength = SUBNO_COMMON_SMALL_REGIONCOLOR
+        Me.skbFormat3.MaxLength = 32
         Me.skbFormat3.MinLength = 0
         Me.skbFormat3.MultiLine = False
         Me.skbFormat3.Name = "skbFormat3"
@@ -467,7 +467,7 @@ Partial Public Class NormalForm
         Me.skbFormat2.ForFileName = False
         Me.skbFormat2.JapaneseEnabled = False
         Me.skbFormat2.Location = New System.Drawing.Point(112, 73)
-        Me.skbFormat2.MaxLength = SUBNO_COMMON_SMALL_REGIONCOLOR
+        Me.skbFormat2.MaxLength = 32
         Me.skbFormat2.MinLength = 0
         Me.skbFormat2.MultiLine = False
         Me.skbFormat2.Name = "skbFormat2"
@@ -476,7 +476,7 @@ Partial Public Class NormalForm
         Me.skbFormat2.RefreshWindow = Me.imgMain
         Me.skbFormat2.Size = New System.Drawing.Size(240, 20)
         Me.skbFormat2.StopChangeEvent = True
-        Me.skbFormat2.TabIndex = COUNT_ALP
+        Me.skbFormat2.TabIndex = 10
         Me.skbFormat2.Text = "SoftKeyboard3"
         Me.skbFormat2.TextIdent = "formatcaption"
         Me.skbFormat2.TextIdentCaption = "formatcaption"
@@ -511,7 +511,7 @@ Partial Public Class NormalForm
         Me.skbFormat1.ForFileName = False
         Me.skbFormat1.JapaneseEnabled = False
         Me.skbFormat1.Location = New System.Drawing.Point(112, 47)
-        Me.skbFormat1.MaxLength = SUBNO_COMMON_SMALL_REGIONCOLOR
+        Me.skbFormat1.MaxLength = 32
         Me.skbFormat1.MinLength = 0
         Me.skbFormat1.MultiLine = False
         Me.skbFormat1.Name = "skbFormat1"
@@ -555,7 +555,7 @@ Partial Public Class NormalForm
         Me.skbFormat0.ForFileName = False
         Me.skbFormat0.JapaneseEnabled = False
         Me.skbFormat0.Location = New System.Drawing.Point(112, 21)
-        Me.skbFormat0.MaxLength = SUBNO_COMMON_SMALL_REGIONCOLOR
+        Me.skbFormat0.MaxLength = 32
         Me.skbFormat0.MinLength = 0
         Me.skbFormat0.MultiLine = False
         Me.skbFormat0.Name = "skbFormat0"

@@ -82,7 +82,7 @@ Partial Public Class NormalForm
         Me.rdoCompare.Name = "rdoCompare"
         Me.rdoCompare.RefreshWindow = Nothing
         Me.rdoCompare.Size = New System.Drawing.Size(170, 21)
-        Me.rdoCompare.TabIndex = COUNT_ALP
+        Me.rdoCompare.TabIndex = 10
         Me.rdoCompare.Text = "文字照合"
         Me.rdoCompare.TextIdent = "InspectMode2"
         Me.rdoCompare.TransparentBackground = True

@@ -149,7 +149,7 @@ Partial Public Class NormalForm
         Me.grpPathSetting.Controls.Add(Me.rdoStringSet)
         Me.grpPathSetting.FrameColor = System.Drawing.Color.RoyalBlue
         Me.grpPathSetting.FrameWidth = 2
-        Me.grpPathSetting.Location = New System.Drawing.Point(COUNT_ALP, 48)
+        Me.grpPathSetting.Location = New System.Drawing.Point(10, 48)
         Me.grpPathSetting.Name = "grpPathSetting"
         Me.grpPathSetting.Size = New System.Drawing.Size(338, 42)
         Me.grpPathSetting.TabIndex = 1
@@ -296,7 +296,7 @@ Partial Public Class NormalForm
         Me.lblCompare3Val.DataIdent = ""
         Me.lblCompare3Val.DataType = FZ_CustomControl.DATATYPE.NONE
         Me.lblCompare3Val.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblCompare3Val.Location = New System.Drawing.Point(15, SUBNO_COMMON_SMALL_CUTIMAGE)
+        Me.lblCompare3Val.Location = New System.Drawing.Point(15, 256)
         Me.lblCompare3Val.Name = "lblCompare3Val"
         Me.lblCompare3Val.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblCompare3Val.RefreshWindow = Nothing
@@ -461,7 +461,7 @@ Partial Public Class NormalForm
         Me.lblCompare2.RefreshWindow = Nothing
         Me.lblCompare2.Size = New System.Drawing.Size(98, 19)
         Me.lblCompare2.StopChangeEvent = True
-        Me.lblCompare2.TabIndex = SUBNO_COMMON_SMALL_REGIONCOLOR
+        Me.lblCompare2.TabIndex = 32
         Me.lblCompare2.Text = "3行目："
         Me.lblCompare2.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblCompare2.TextIdent = "string3"
@@ -606,7 +606,7 @@ Partial Public Class NormalForm
         Me.lblMaxPageCount.RefreshWindow = Nothing
         Me.lblMaxPageCount.Size = New System.Drawing.Size(33, 16)
         Me.lblMaxPageCount.StopChangeEvent = True
-        Me.lblMaxPageCount.TabIndex = MAX_CHARACTER
+        Me.lblMaxPageCount.TabIndex = 41
         Me.lblMaxPageCount.Text = "/ 5"
         Me.lblMaxPageCount.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblMaxPageCount.TextIdent = ""
@@ -624,7 +624,7 @@ Partial Public Class NormalForm
         Me.lblPage.RefreshWindow = Nothing
         Me.lblPage.Size = New System.Drawing.Size(60, 16)
         Me.lblPage.StopChangeEvent = True
-        Me.lblPage.TabIndex = COUNT_SYM_END
+        Me.lblPage.TabIndex = 40
         Me.lblPage.Text = "ページ :"
         Me.lblPage.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblPage.TextIdent = "pageNo"
@@ -694,7 +694,7 @@ Partial Public Class NormalForm
         Me.btnL.ImageDisabled = Nothing
         Me.btnL.ImageEnabledOFF = Nothing
         Me.btnL.ImageEnabledON = Nothing
-        Me.btnL.Location = New System.Drawing.Point(COUNT_SYM_END, 45)
+        Me.btnL.Location = New System.Drawing.Point(40, 45)
         Me.btnL.Name = "btnL"
         Me.btnL.RefreshWindow = Nothing
         Me.btnL.Size = New System.Drawing.Size(27, 20)

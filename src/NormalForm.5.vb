@@ -193,7 +193,7 @@ Partial Public Class NormalForm
         chkEnableDBList(29) = chkEnableDB29
         chkEnableDBList(30) = chkEnableDB30
         chkEnableDBList(31) = chkEnableDB31
-        chkEnableDBList(SUBNO_COMMON_SMALL_REGIONCOLOR) = chkEnableDB32
+        chkEnableDBList(32) = chkEnableDB32
         chkEnableDBList(33) = chkEnableDB33
         chkEnableDBList(34) = chkEnableDB34
         chkEnableDBList(COUNT_ALP_END) = chkEnableDB35
@@ -236,7 +236,7 @@ Partial Public Class NormalForm
         menuIndexList(29) = MenuItemCodeT
         menuIndexList(30) = MenuItemCodeU
         menuIndexList(31) = MenuItemCodeV
-        menuIndexList(SUBNO_COMMON_SMALL_REGIONCOLOR) = MenuItemCodeW
+        menuIndexList(32) = MenuItemCodeW
         menuIndexList(33) = MenuItemCodeX
         menuIndexList(34) = MenuItemCodeY
         menuIndexList(COUNT_ALP_END) = MenuItemCodeZ

@@ -11,7 +11,7 @@ Partial Public Class NormalForm
         '
         Me.chkEnableDB2.Name = "chkEnableDB2"
         Me.chkEnableDB2.RefreshWindow = Nothing
-        Me.chkEnableDB2.Size = New System.Drawing.Size(COUNT_SYM_END, 21)
+        Me.chkEnableDB2.Size = New System.Drawing.Size(40, 21)
         Me.chkEnableDB2.TabIndex = 15
         Me.chkEnableDB2.Text = "2"
         Me.chkEnableDB2.TextIdent = ""
@@ -24,7 +24,7 @@ Partial Public Class NormalForm
         Me.chkEnableDB1.Location = New System.Drawing.Point(13, 188)
         Me.chkEnableDB1.Name = "chkEnableDB1"
         Me.chkEnableDB1.RefreshWindow = Nothing
-        Me.chkEnableDB1.Size = New System.Drawing.Size(COUNT_SYM_END, 21)
+        Me.chkEnableDB1.Size = New System.Drawing.Size(40, 21)
         Me.chkEnableDB1.TabIndex = 14
         Me.chkEnableDB1.Text = "1"
         Me.chkEnableDB1.TextIdent = ""
@@ -37,7 +37,7 @@ Partial Public Class NormalForm
         Me.chkEnableDB0.Location = New System.Drawing.Point(13, 161)
         Me.chkEnableDB0.Name = "chkEnableDB0"
         Me.chkEnableDB0.RefreshWindow = Nothing
-        Me.chkEnableDB0.Size = New System.Drawing.Size(COUNT_SYM_END, 21)
+        Me.chkEnableDB0.Size = New System.Drawing.Size(40, 21)
         Me.chkEnableDB0.TabIndex = 13
         Me.chkEnableDB0.Text = "0"
         Me.chkEnableDB0.TextIdent = ""
@@ -129,7 +129,7 @@ Partial Public Class NormalForm
         Me.chbIsRegistAll.DataIdent = "isRegisterAll"
         Me.chbIsRegistAll.DataType = FZ_CustomControl.DATATYPE.LWORD
         Me.chbIsRegistAll.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.chbIsRegistAll.Location = New System.Drawing.Point(COUNT_ALP, 82)
+        Me.chbIsRegistAll.Location = New System.Drawing.Point(10, 82)
         Me.chbIsRegistAll.Name = "chbIsRegistAll"
         Me.chbIsRegistAll.RefreshWindow = Nothing
         Me.chbIsRegistAll.Size = New System.Drawing.Size(325, 21)
@@ -153,10 +153,10 @@ Partial Public Class NormalForm
         Me.btnRegister.ImageDisabled = Nothing
         Me.btnRegister.ImageEnabledOFF = Nothing
         Me.btnRegister.ImageEnabledON = Nothing
-        Me.btnRegister.Location = New System.Drawing.Point(189, COUNT_SYM)
+        Me.btnRegister.Location = New System.Drawing.Point(189, 36)
         Me.btnRegister.Name = "btnRegister"
         Me.btnRegister.RefreshWindow = Nothing
-        Me.btnRegister.Size = New System.Drawing.Size(100, COUNT_SYM_END)
+        Me.btnRegister.Size = New System.Drawing.Size(100, 40)
         Me.btnRegister.StopChangeEvent = True
         Me.btnRegister.TabIndex = 55
         Me.btnRegister.Text = "文字登録"
@@ -178,10 +178,10 @@ Partial Public Class NormalForm
         Me.btnMeasDicRegist.ImageDisabled = Nothing
         Me.btnMeasDicRegist.ImageEnabledOFF = Nothing
         Me.btnMeasDicRegist.ImageEnabledON = Nothing
-        Me.btnMeasDicRegist.Location = New System.Drawing.Point(50, COUNT_SYM)
+        Me.btnMeasDicRegist.Location = New System.Drawing.Point(50, 36)
         Me.btnMeasDicRegist.Name = "btnMeasDicRegist"
         Me.btnMeasDicRegist.RefreshWindow = Nothing
-        Me.btnMeasDicRegist.Size = New System.Drawing.Size(100, COUNT_SYM_END)
+        Me.btnMeasDicRegist.Size = New System.Drawing.Size(100, 40)
         Me.btnMeasDicRegist.StopChangeEvent = True
         Me.btnMeasDicRegist.TabIndex = 54
         Me.btnMeasDicRegist.Text = "確認計測"
@@ -219,7 +219,7 @@ Partial Public Class NormalForm
         Me.btnUpdate.Location = New System.Drawing.Point(247, 584)
         Me.btnUpdate.Name = "btnUpdate"
         Me.btnUpdate.RefreshWindow = Nothing
-        Me.btnUpdate.Size = New System.Drawing.Size(120, COUNT_SYM_END)
+        Me.btnUpdate.Size = New System.Drawing.Size(120, 40)
         Me.btnUpdate.StopChangeEvent = True
         Me.btnUpdate.TabIndex = 12
         Me.btnUpdate.Text = "日付更新"
@@ -716,7 +716,7 @@ Partial Public Class NormalForm
         Me.vsFirstYearJpnEra.RefreshWindow = Nothing
         Me.vsFirstYearJpnEra.Size = New System.Drawing.Size(180, 25)
         Me.vsFirstYearJpnEra.StopChangeEvent = True
-        Me.vsFirstYearJpnEra.TabIndex = COUNT_ALP
+        Me.vsFirstYearJpnEra.TabIndex = 10
         Me.vsFirstYearJpnEra.Text = "ValueSetControl1"
         Me.vsFirstYearJpnEra.TextIdent = ""
         Me.vsFirstYearJpnEra.TransparentBackground = True

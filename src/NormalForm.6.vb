@@ -491,7 +491,7 @@ LimCompare1.ValueChanged, LimCompare2.ValueChanged, LimCompare3.ValueChanged, Li
         Handles btnAllNumON.Click
         ' Digits are checkboxes 0–9; letters run COUNT_ALP..COUNT_ALP_END and symbols
         ' COUNT_SYM..COUNT_SYM_END.
-        For i As Integer = 0 To 9
+        For i As Integer = COUNT_NUM To COUNT_NUM_END
 
             chkEnableDBList(i).Checked = True
 
@@ -502,7 +502,7 @@ LimCompare1.ValueChanged, LimCompare2.ValueChanged, LimCompare3.ValueChanged, Li
     '---< 全ての文字 全OFF >---
     Private Sub btnAllNumOFF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
       Handles btnAllNumOFF.Click
-        For i As Integer = 0 To 9
+        For i As Integer = COUNT_NUM To COUNT_NUM_END
 
             chkEnableDBList(i).Checked = False
 

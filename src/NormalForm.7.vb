@@ -247,8 +247,8 @@ Partial Public Class NormalForm
                 ' Each label shows No + offset. For months (offset 1, max 12), lblc00 shows "01:",
                 ' lblc11 shows "12:", and lblc12 is hidden because 13 > 12.
                 If (No + offset) <= max Then ' max以下なら許可
-                    ' Values below COUNT_ALP get a leading "0", so every label is two digits wide.
-                    If (No + offset) < COUNT_ALP Then
+                    ' Values below 10 get a leading "0", so every label is two digits wide.
+                    If (No + offset) < 10 Then
                         lblc.Text = "0" & (No + offset).ToString & ":"  ' 01~09
                     Else
                         lblc.Text = (No + offset).ToString & ":"        ' 10~
