@@ -72,11 +72,9 @@ Partial Public Class ExpressionForm
         ' box must hold focus for any key to work.
         If isOverLength() Or (txtString.Focused = False) Then Return
         If txtString.Focused Then
-            Dim btnCustom = _
-            DirectCast(sender, ImageButton)
             ' SelectedText replaces any selected text with the caption. With "XY" selected,
             ' pressing "A" leaves one character in their place.
-            txtString.SelectedText = btnCustom.Text
+            txtString.SelectedText = DirectCast(sender, ImageButton).Text
             txtString.ScrollToCaret()
 
         End If
@@ -89,11 +87,9 @@ Partial Public Class ExpressionForm
     Private Sub btnDate_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         If isOverLength() Or (txtString.Focused = False) Then Return
         If txtString.Focused Then
-            Dim btnCustom = _
-            DirectCast(sender, ImageButton)
             ' Date and time tokens are stored with a trailing "#". For example, a button captioned
             ' "yy" inserts "yy#", three characters.
-            txtString.SelectedText = btnCustom.Text & "#"
+            txtString.SelectedText = DirectCast(sender, ImageButton).Text & "#"
             txtString.ScrollToCaret()
 
         End If
@@ -114,24 +110,14 @@ Partial Public Class ExpressionForm
     End Sub
 
     Private Sub btnFLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFLeft.Click
-
-        Dim cnt As Integer
-
-        cnt = GetLeftLength()
-
         ' The step size comes from GetLeftLength rather than a fixed single character.
-        txtString.SelectionStart = txtString.SelectionStart - (cnt)
+        txtString.SelectionStart = txtString.SelectionStart - GetLeftLength()
 
     End Sub
 
     Private Sub btnFRight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFRight.Click
-
-        Dim cnt As Integer
-
-        cnt = GetRightLength()
-
         ' The step size comes from GetRightLength, matching the left move.
-        txtString.SelectionStart = txtString.SelectionStart + cnt
+        txtString.SelectionStart = txtString.SelectionStart + GetRightLength()
 
     End Sub
 #End Region

@@ -512,7 +512,7 @@ Partial Public Class NormalForm
 
             ' 保存先に同一ファイル名があるかチェック(上書きしない場合はやめる)
             If FZ_FormBase.FZ_FormBase.IsExistFile(SavePath) Then
-                If FZ_CustomControl.MessageDialog.Show(CStr(Chr(34) & SavePath & Chr(34) & GetText("OverwriteMessage1") & vbCrLf & GetText("OverwriteMessage2")), GetText("OverwriteTitle"), MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.No Then
+                If FZ_CustomControl.MessageDialog.Show(Chr(34) & SavePath & Chr(34) & GetText("OverwriteMessage1") & vbCrLf & GetText("OverwriteMessage2"), GetText("OverwriteTitle"), MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.No Then
                     ' This exit skips the Dispose further down, so the dialog is released here.
                     FileExplr.Dispose()
                     Exit Sub

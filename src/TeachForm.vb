@@ -17,7 +17,7 @@ Public Class TeachForm
         'この呼び出しはWindows フォーム デザイナで必要です。
         InitializeComponent()
 
-        parentForm = CType(form, NormalForm)
+        parentForm = form
 
         'テキストセット
         Me.Text = parentForm.GetText("teachformtitle")
@@ -49,17 +49,13 @@ Public Class TeachForm
     '戻値:なし
     '----------------------------------------------------------------------------------
     Private Sub TeachForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        ' Holds the stored LiteTeach value, where 1 means simple teaching is on.
-        Dim a As Double
-
         Me.skbFormat0.TextString = Me.parentForm.UnitDataS("teachString0")
         Me.skbFormat1.TextString = Me.parentForm.UnitDataS("teachString1")
         Me.skbFormat2.TextString = Me.parentForm.UnitDataS("teachString2")
         Me.skbFormat3.TextString = Me.parentForm.UnitDataS("teachString3")
 
-        a = Me.parentForm.UnitDataN("LiteTeach")
-        ' Any stored value other than 1 counts as off.
-        If a = 1 Then
+        ' A stored LiteTeach of 1 means simple teaching is on; any other value counts as off.
+        If Me.parentForm.UnitDataN("LiteTeach") = 1 Then
             Me.chkLiteTeach.Checked = True
         Else
             Me.chkLiteTeach.Checked = False
