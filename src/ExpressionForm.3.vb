@@ -82,7 +82,7 @@ Partial Public Class ExpressionForm
     ''' token counts 1 in all. Code letters, "#" and unclosed tokens count 0, so "abm12#e34#" gives
     ''' 2+2+1 = 5.
     ''' </summary>
-    Private Function isStringLength() As Integer
+    Private Function GetStringLength() As Integer
         Dim retLen As Integer = 0
 
         Dim exprText As String
@@ -93,7 +93,7 @@ Partial Public Class ExpressionForm
 
         Dim searchChar As String
         Dim mvFlag As Integer = 0
-        Dim temCount As Integer
+        Dim tokenCount As Integer
         For i As Integer = 0 To textLen - 1
             searchChar = exprText.Substring(i, 1)
 
@@ -103,14 +103,14 @@ Partial Public Class ExpressionForm
                 mvFlag = 2
             ElseIf searchChar = "#" Then
                 mvFlag = 0
-                retLen = retLen + temCount
-                temCount = 0
+                retLen = retLen + tokenCount
+                tokenCount = 0
             ElseIf mvFlag = 0 Then
                 retLen = retLen + 1
             ElseIf mvFlag = 1 Then
-                temCount = temCount + 1
+                tokenCount = tokenCount + 1
             ElseIf mvFlag = 2 Then
-                temCount = 1
+                tokenCount = 1
             End If
 
         Next
@@ -122,7 +122,7 @@ Partial Public Class ExpressionForm
         ' The selection is left out because typing replaces it. Reaching either limit, not only
         ' passing it, shows the warning.
         If (Me.txtString.Text.Length - Me.txtString.SelectionLength >= Me.txtString.MaxLength) Or _
-            (Me.isStringLength() >= Me.StringMax) Then
+            (Me.GetStringLength() >= Me.StringMax) Then
             Return True
         Else
             Return False

@@ -112,14 +112,14 @@ Public Class NonstopForm
 
     'ここから必須の処理
     Private Sub tcNonstop_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tcNonstop.SelectedIndexChanged
-        Dim index As Integer
+        Dim selectedIndex As Integer
 
-        index = Me.tcNonstop.SelectedIndex
-        If index >= 0 Then
+        selectedIndex = Me.tcNonstop.SelectedIndex
+        If selectedIndex >= 0 Then
             ' A control has one parent, so adding the buttons to the shown page moves them there
             ' from any other page.
-            Me.tcNonstop.TabPages(index).Controls.Add(Me.btnOK)
-            Me.tcNonstop.TabPages(index).Controls.Add(Me.btnCancel)
+            Me.tcNonstop.TabPages(selectedIndex).Controls.Add(Me.btnOK)
+            Me.tcNonstop.TabPages(selectedIndex).Controls.Add(Me.btnCancel)
         End If
     End Sub
 
@@ -228,7 +228,7 @@ Public Class NonstopForm
                 LimCompare3.Enabled = CInt(get_UnitDataN("chkChoose3")) = 1
                 LimCompare4.Enabled = CInt(get_UnitDataN("chkChoose4")) = 1
 
-                Dim index As Integer = CInt(get_UnitDataN("updateDivString"))
+                Dim div As Integer = CInt(get_UnitDataN("updateDivString"))
                 lbl0Val.Text = get_UnitDataS("targetString0")
                 lbl1Val.Text = get_UnitDataS("targetString1")
                 lbl2Val.Text = get_UnitDataS("targetString2")
@@ -279,11 +279,11 @@ Public Class NonstopForm
         RefreshListParam()
 
         '計測データの更新
-        UpdateMeaureData()
+        UpdateMeasureData()
 
     End Sub
     '計測データの更新
-    Private Sub UpdateMeaureData()
+    Private Sub UpdateMeasureData()
         ' These are measured counts, shown only and never saved by OK.
         lblCharaCount0Val.Text = get_UnitDataN("characterNum0").ToString()
         lblCharaCount1Val.Text = get_UnitDataN("characterNum1").ToString()
@@ -378,7 +378,7 @@ Public Class NonstopForm
     End Sub
 
     '類似度変更
-    Private Sub sepsetScore_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles valRespectiveScore.ValueChanged
+    Private Sub valRespectiveScore_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles valRespectiveScore.ValueChanged
         If listProcessFlag = True Then Return
         ' With chkAllSet checked, every row takes the same similarity.
         If chkAllSet.Checked = True Then
@@ -392,7 +392,7 @@ Public Class NonstopForm
     End Sub
 
     '安定度変更
-    Private Sub sepsetDiff_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles valRespectiveDiff.ValueChanged
+    Private Sub valRespectiveDiff_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles valRespectiveDiff.ValueChanged
         If listProcessFlag = True Then Return
         ' With chkAllSet checked, every row takes the same stability.
         If chkAllSet.Checked = True Then

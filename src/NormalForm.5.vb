@@ -590,9 +590,9 @@ Partial Public Class NormalForm
     ''' measured counts and strings are redisplayed.
     ''' </summary>
     Private Sub btnMeasJudge_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMeasJudge.Click
-        Dim mesureId As Integer
+        Dim measureId As Integer
         '   機能：計測を行なう
-        mesureId = CInt(UnitDataN("measure"))
+        measureId = CInt(UnitDataN("measure"))
 
         '取得した値を更新
         UpdateMeasureData()

@@ -173,7 +173,7 @@ Partial Public Class NormalForm
     End Sub
 
     '---< 個別の基準値をListに設定 >---
-    Private Sub sepsetScore_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+    Private Sub valRespectiveScore_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
         Handles valRespectiveScore.ValueChanged
 
         ' Set while listParam_SelectedIndexChanged loads this control; ignoring that change keeps
@@ -195,7 +195,7 @@ Partial Public Class NormalForm
     End Sub
 
     '---< 個別の差分値をListに設定 >---
-    Private Sub sepsetDiff_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+    Private Sub valRespectiveDiff_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
         Handles valRespectiveDiff.ValueChanged
 
         ' Same guard as the score handler: skip changes made while a list row is being loaded.
@@ -660,13 +660,13 @@ LimCompare1.ValueChanged, LimCompare2.ValueChanged, LimCompare3.ValueChanged, Li
         Handles btnRegister.Click
 
         ' -1 means registration failed; any other value is the count shown to the user.
-        Dim div As Integer = UnitDataN("register")
+        Dim registerCount As Integer = UnitDataN("register")
 
 
-        If div = -1 Then
+        If registerCount = -1 Then
             MessageDialog.Show(GetText("errRegister"), GetText("MsgboxTitle"), MessageBoxButtons.OK)
         Else
-            MessageDialog.Show(GetText("registerCount") + " " + div.ToString, GetText("btnRegister"), MessageBoxButtons.OK)
+            MessageDialog.Show(GetText("registerCount") + " " + registerCount.ToString, GetText("btnRegister"), MessageBoxButtons.OK)
         End If
         ' Returns to the state before measuring: Register disabled, original message shown, common
         ' image.

@@ -6,7 +6,7 @@ Partial Public Class NormalForm
     ''' dropped. The line button must already show the target line before this control is set from
     ''' code, or the value lands on the wrong line.
     ''' </summary>
-    Private Sub vsTermYear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vsTermYear.ValueChanged
+    Private Sub vsTermYear_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vsTermYear.ValueChanged
         If rdoLineNo0.Checked Then
             UnitDataN("TermYear0") = vsTermYear.Value
 
@@ -22,7 +22,7 @@ Partial Public Class NormalForm
         End If
     End Sub
 
-    Private Sub vsTermMonth_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vsTermMonth.ValueChanged
+    Private Sub vsTermMonth_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vsTermMonth.ValueChanged
         If rdoLineNo0.Checked Then
             UnitDataN("TermMonth0") = vsTermMonth.Value
 
@@ -38,7 +38,7 @@ Partial Public Class NormalForm
         End If
     End Sub
 
-    Private Sub vsTermDay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vsTermDay.ValueChanged
+    Private Sub vsTermDay_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vsTermDay.ValueChanged
         If rdoLineNo0.Checked Then
             UnitDataN("TermDay0") = vsTermDay.Value
 
@@ -131,7 +131,7 @@ Partial Public Class NormalForm
     ''' <summary>
     ''' Follows the same per-line rule as the term handlers: only the checked line's key is written.
     ''' </summary>
-    Private Sub vsFirstYearJpnEra_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vsFirstYearJpnEra.ValueChanged
+    Private Sub vsFirstYearJpnEra_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vsFirstYearJpnEra.ValueChanged
         If rdoLineNo0.Checked Then
             UnitDataN("firstYearJpnEra0") = vsFirstYearJpnEra.Value
 

@@ -212,7 +212,7 @@ Partial Public Class NormalForm
     ''' </summary>
     Private Const CHARACTERLIST As String = "0123456789ABCDEFGHIJKLMNOPQRSTUVWXYZ/:()+"
     Private registerLine As Integer
-    Private regsiterNo As Integer
+    Private registerNo As Integer
     'システム設定更新フラグ（空文字に変更が加えられた（0:なし 1:あり））
 
 End Class
