@@ -113,9 +113,8 @@ Partial Class ExpressionForm
     Friend WithEvents btnSPlus As FZ_CustomControl.ImageButton
 
     ''' <summary>
-    ''' Dim at class level makes these two fields Private to ExpressionForm. Nothing here assigns
-    ''' them, so ParentProcItem stays Nothing and StringMax stays 0 until this class sets them. Code
-    ''' that reads them first must allow for those defaults.
+    ''' Dim at class level makes this field Private to ExpressionForm. The constructor sets it to the
+    ''' screen that opened the dialog, whose texts the Load handler reads.
     ''' </summary>
     Dim ParentProcItem As ProcItemForm.ProcItemForm
 
