@@ -1,6 +1,6 @@
 Imports CharacterRecognition_UI
 
-''' <summary>J11 date verification (tab 5) and J12 code strings with file load/save (tab 6).</summary>
+''' <summary>Date verification (tab 5) and code strings with file load/save (tab 6).</summary>
 Public Class DateAndCodeTests
     ''' <summary>Answers the file dialog as a person does: types the path as the file name and accepts.</summary>
     Private Shared Function ChooseFile(path As String, Optional shown As List(Of String) = Nothing) As Action(Of Form)

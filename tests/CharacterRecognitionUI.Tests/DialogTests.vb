@@ -1,6 +1,6 @@
 Imports CharacterRecognition_UI
 
-''' <summary>The dialogs: teaching (J5), compare expressions (J8), NonstopForm edits (J17) and its OK and Cancel (J18).</summary>
+''' <summary>The dialogs: teaching, compare expressions, NonstopForm edits and its OK and Cancel.</summary>
 Public Class DialogTests
 
     ''' <summary>The expression keyboard's text box with its caret at position.</summary>
@@ -15,7 +15,6 @@ Public Class DialogTests
         Return New Dictionary(Of String, String)(Controller.Data, StringComparer.OrdinalIgnoreCase)
     End Function
 
-    ' J5
     <Fact>
     Public Sub TeachShowsStoredStringsReflectsResultAndOkStoresThem()
         Dim screen As NormalForm = Open("normal", "teachString0 = AB12", "teachString3 = Z9", "LiteTeach = 0",
@@ -54,7 +53,7 @@ Public Class DialogTests
         End Try
     End Sub
 
-    ' J5: the simple-teach box stores at once; Cancel stores no string and no teaching
+    ' The simple-teach box stores at once; Cancel stores no string and no teaching
     <Fact>
     Public Sub TeachSimpleBoxStoresAtOnceAndCancelStoresNoString()
         Dim screen As NormalForm = Open("normal", "teachString0 = AB", "LiteTeach = 1", "readString0 = R0")
@@ -91,7 +90,6 @@ Public Class DialogTests
         End Try
     End Sub
 
-    ' J8
     <Fact>
     Public Sub CompareExpressionFromNormalFormInsertsKeysAndOkStoresIt()
         Dim screen As NormalForm = Open("normal", "checkMode = 2", "checkSet = 0", "compareString1 = AB")
@@ -129,7 +127,7 @@ Public Class DialogTests
         End Try
     End Sub
 
-    ' J8 from NonstopForm: OK puts the text in the field, Cancel leaves it, nothing is stored
+    ' From NonstopForm: OK puts the text in the field, Cancel leaves it, nothing is stored
     <Fact>
     Public Sub CompareExpressionFromNonstopFormFillsOnlyTheField()
         Dim screen As NonstopForm = Open("nonstop", "checkMode = 2", "checkSet = 0", "compareString2 = X1")
@@ -225,7 +223,6 @@ Public Class DialogTests
         End Try
     End Sub
 
-    ' J17
     <Fact>
     Public Sub NonstopEditsShowInControlsAndStoreNothing()
         Dim screen As NonstopForm = Open("nonstop", "checkMode = 2", "checkSet = 1", "respectiveSetting = 0",
@@ -289,7 +286,6 @@ Public Class DialogTests
         End Try
     End Sub
 
-    ' J18
     <Fact>
     Public Sub NonstopOkWritesEveryValueAndCancelWritesNothing()
         Dim scene As String() = {"checkMode = 2", "checkSet = 1", "judgeScore = 70", "lowerScore7 = 40", "chkChoose2 = 1", "compareString1 = Q"}

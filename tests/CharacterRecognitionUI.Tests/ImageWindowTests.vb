@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports CharacterRecognition_UI
 
-' The image window jobs of NormalForm: the region (J3) and the dictionary registration (J10).
+' The image window jobs of NormalForm: the region and the dictionary registration.
 ' A person's mouse on the image is raised through the window's own OnMouseDown/OnMouseMove/OnMouseUp.
 ' Under Mono, ContextMenu.Show runs its own message loop until the menu closes, as a modal dialog does:
 ' the menu is answered from a timer while it is open, then closed as a click on one of its items closes it.

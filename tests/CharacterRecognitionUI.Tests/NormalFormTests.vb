@@ -1,7 +1,7 @@
 Imports CharacterRecognition_UI
 Imports FZ_CustomControl
 
-''' <summary>NormalForm's jobs that rest on the bound controls (J2, J4, J6, J7, J9, J13, J15) and the binding rules.</summary>
+''' <summary>NormalForm's jobs that rest on the bound controls: tabs, measurement, judgement, compare, dictionary, output and refresh, and the binding rules.</summary>
 Public Class NormalFormTests
     Private Const SUBNO_COMMON As Integer = 10000
 
@@ -19,7 +19,7 @@ Public Class NormalFormTests
     End Function
 
     <Fact>
-    Public Sub J2_TabsMoveTheSharedControlsAndPickTheImage()
+    Public Sub TabsMoveTheSharedControlsAndPickTheImage()
         Dim screen As NormalForm = Open("normal", "dispBinImage = 1", "dispDictionary = 1", "dicUnit = 3", "operateLineNo = 0",
                                         "termYear2 = 7", "flagMonth1 = 1")
         Try
@@ -68,7 +68,7 @@ Public Class NormalFormTests
     End Sub
 
     <Fact>
-    Public Sub J4_MeasurementParametersAreStoredThroughTheirControls()
+    Public Sub MeasurementParametersAreStoredThroughTheirControls()
         Dim screen As NormalForm = Open("normal", "characterColor = 0", "readMode = 0", "deleteFrame = 1", "fontNo = 0",
                                         "maxWidthSettingManual = 1", "maxWidth = 80")
         Try
@@ -126,7 +126,7 @@ Public Class NormalFormTests
     End Sub
 
     <Fact>
-    Public Sub J6_JudgementLayoutsAndTheCharacterList()
+    Public Sub JudgementLayoutsAndTheCharacterList()
         Dim screen As NormalForm = Open("normal", "checkMode = 0", "respectiveSetting = 0", "lowerScore5 = 44", "lowerDiff5 = 11",
                                         "characterNum0 = 3", "checkSet = 0", "targetString0 = OLD", "allSetting = 0")
         Try
@@ -192,7 +192,7 @@ Public Class NormalFormTests
     End Sub
 
     <Fact>
-    Public Sub J7_CompareSettings()
+    Public Sub CompareSettings()
         Dim screen As NormalForm = Open("normal", "checkMode = 2", "checkSet = 0", "unitChoose = 2", "chkChoose1 = 1",
                                         "targetString0 = LOT", "targetString1 = 1226")
         Try
@@ -232,7 +232,7 @@ Public Class NormalFormTests
     End Sub
 
     <Fact>
-    Public Sub J9_DictionarySettings()
+    Public Sub DictionarySettings()
         Dim screen As NormalForm = Open("normal", "dicScene = -1", "dicUnit = 3", "enableDB09 = 1", "enableDB10 = 0", "enableDB36 = 1",
                                         "dispDictionary = 1")
         Try
@@ -303,7 +303,7 @@ Public Class NormalFormTests
     End Sub
 
     <Fact>
-    Public Sub J13_OutputSettings()
+    Public Sub OutputSettings()
         Dim screen As NormalForm = Open("normal", "overallJudge = 0", "outputFlag = 1", "outputDevice = 0")
         Try
             ShowTab(screen, 7)
@@ -329,7 +329,7 @@ Public Class NormalFormTests
     End Sub
 
     <Fact>
-    Public Sub J15_RefreshShowsValuesChangedMeanwhile()
+    Public Sub RefreshShowsValuesChangedMeanwhile()
         Dim screen As NormalForm = Open("normal", "checkMode = 0", "dicUnit = 1", "unitChoose = 2", "characterNum0 = 3",
                                         "lowerScore3 = 50", "termYear0 = 2", "maxWidthSettingManual = 1", "outputFlag = 1")
         Try
