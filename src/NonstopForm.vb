@@ -9,7 +9,7 @@ Public Class NonstopForm
     Private Const COUNT_NUM_END As Integer = 9
     Private Const COUNT_ALP As Integer = 10
     Private Const COUNT_ALP_END As Integer = 35
-    Private Const COUNT_SYM As Integer = 35
+    Private Const COUNT_SYM As Integer = 36
     ''' <summary>
     ''' Loops run 0 to COUNT_SYM_END, which is 41 rows, one per character of CHARACTERLIST, so the
     ''' list and this constant must stay the same length.

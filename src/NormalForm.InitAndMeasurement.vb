@@ -329,7 +329,6 @@ Partial Public Class NormalForm
         chkRotationRobust.RefreshWindow = Nothing
         chkItaricRobust.RefreshWindow = Nothing
         limHyphen.RefreshWindow = Nothing
-        limHyphen.RefreshWindow = Nothing
         rdoFontNormal.RefreshWindow = Nothing
         rdoFontDot.RefreshWindow = Nothing
         sldTreshold.RefreshWindow = Nothing
@@ -440,7 +439,6 @@ Partial Public Class NormalForm
         chkDeleteFrame.RefreshWindow = imgMain
         chkRotationRobust.RefreshWindow = imgMain
         chkItaricRobust.RefreshWindow = imgMain
-        limHyphen.RefreshWindow = imgMain
         limHyphen.RefreshWindow = imgMain
         rdoFontNormal.RefreshWindow = imgMain
         rdoFontDot.RefreshWindow = imgMain
